@@ -91,6 +91,7 @@ Partial Public Class Frm_Main
                 Dim ReturnValue As Integer
 
                 ReturnValue = SettingFileRead(iFileName)
+                ReCalc()
             End If
 
         End With

@@ -206,12 +206,13 @@ Partial Public Class Frm_Main
         Dim iResult As Integer = MemberInfoFileRead()
 
         ' Any nonzero result rebuilds the default roster in place. The loop writes indices 0 to
-        ' 35, so iMemberInfoArray must hold at least 36 entries or the assignment throws.
+        ' 37, one for each name in the name lists, so iMemberInfoArray must hold at least 38
+        ' entries or the assignment throws.
         If iResult <> 0 Then
 
-            ' Each index from 0 to 35 has its own Case, so every entry gets a name. Adding a
+            ' Each index from 0 to 37 has its own Case, so every entry gets a name. Adding a
             ' member means widening the loop bound and adding a Case together.
-            For iObjCnt As Integer = 0 To 35
+            For iObjCnt As Integer = 0 To 37
                 '必ず名前を初期化する。
                 Select Case iObjCnt
                     Case 0
@@ -287,6 +288,10 @@ Partial Public Class Frm_Main
                         iMemberInfoArray(iObjCnt).Name = "陽奈"
                     Case 35
                         iMemberInfoArray(iObjCnt).Name = "ティエラ"
+                    Case 36
+                        iMemberInfoArray(iObjCnt).Name = "小春"
+                    Case 37
+                        iMemberInfoArray(iObjCnt).Name = "翠"
 
                 End Select
 
@@ -309,6 +314,7 @@ Partial Public Class Frm_Main
                     .AbiValue3 = "0"
                     .AbiType4 = "---"
                     .AbiValue4 = "0"
+                    .CriUp = "0"
                 End With
             Next iObjCnt
 
