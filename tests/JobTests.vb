@@ -19,6 +19,13 @@ Public Class JobTests
                        Assert.Equal({"---", "---", "---"}, {.Lbl_Result_Max.Text, .Lbl_Result_Ave.Text, .Lbl_Result_Min.Text})
                    End With
                End Sub)
+        ' The exe itself: My.Application opens Frm_Main and keeps running, where it would stop at
+        ' once with no startup form.
+        Dim exe As New ProcessStartInfo("mono", """" & GetType(Frm_Main).Assembly.Location & """") With {.UseShellExecute = False}
+        Using program = Process.Start(exe)
+            Assert.False(program.WaitForExit(5000))
+            program.Kill()
+        End Using
     End Sub
 
     <Fact>
@@ -83,10 +90,7 @@ Public Class JobTests
                        Assert.False(Ui.Takes(.Txt_StrikerA_ATK, "."c))
                        Assert.True(Ui.Takes(.Txt_StrikerA_ATK, "7"c))
                        Assert.True(Ui.Takes(.Txt_Skill_once_Rate, "."c))
-                       .Txt_StrikerA_ATK.Focus()
-                       .Txt_StrikerA_ATK.Text = ""
-                       .Txt_StrikerA_CriticalBuff.Focus()
-                       Application.DoEvents()
+                       Ui.Leave(.Txt_StrikerA_ATK, "", .Txt_StrikerA_CriticalBuff)
                        Assert.Equal("0", .Txt_StrikerA_ATK.Text)
                        Assert.Equal("1,841,249", .Lbl_StrikerATK_Sum.Text)
                    End With

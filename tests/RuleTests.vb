@@ -63,10 +63,7 @@ Public Class RuleTests
                                   .Tab_StrikerSelect.SelectedTab = .TabPageG
                                   .Txt_Skill_2times_Rate.Text = ""
                                   Assert.False(Ui.Takes(.Txt_Skill_2times_Rate, "."c))
-                                  .Txt_Skill_2times_Rate.Focus()
-                                  .Txt_Skill_2times_Rate.Text = "1.2.3"
-                                  .Txt_Skill_once_Rate.Focus()
-                                  Application.DoEvents()
+                                  Ui.Leave(.Txt_Skill_2times_Rate, "1.2.3", .Txt_Skill_once_Rate)
                                   Assert.Equal("0", .Txt_Skill_2times_Rate.Text)
                                   Assert.Equal("95.0", .Lbl_Skill_3times_Rate.Text)
                               End With

@@ -122,6 +122,14 @@ Friend Module Ui
         Return Not e.Handled
     End Function
 
+    ''' <summary>Puts text in box and moves the focus on to following, as a user leaving it does.</summary>
+    Public Sub Leave(box As TextBox, text As String, following As Control)
+        box.Focus()
+        box.Text = text
+        following.Focus()
+        Application.DoEvents()
+    End Sub
+
     ''' <summary>The text of every box and list of the team, by control name.</summary>
     Public Function Team() As Dictionary(Of String, String)
         Return Boxes(Main).Where(Function(c) c IsNot Main.Txt_Result).ToDictionary(Function(c) c.Name, Function(c) c.Text)
