@@ -17,14 +17,17 @@ Partial Public Class Frm_Main
         Txt_Initial_Critical_Striker.Text = "10"
         Txt_Initial_Combo_Striker.Text = "10"
         Txt_Initia_Critical_Assist.Text = "10"
-        ' ReCalc converts every attack and rate box, so an empty or non-numeric box raises an
-        ' exception here.
         Call ReCalc()
     End Sub
 
     'FUNCTIONS
     '============================================================================================
     Private Sub ReCalc()
+        ' An empty or non-numeric box would make the conversions below throw, so the input check
+        ' names it instead and nothing is recomputed.
+        If (Function_ChkValue()) Then
+            Exit Sub
+        End If
         ' CInt rounds each value to a whole number, and a total above Integer.MaxValue overflows.
         ' "#,0" groups thousands, e.g. 12345 shows as "12,345".
         Lbl_StrikerATK_Sum.Text = Math.Floor(CDec(CInt(Txt_StrikerA_ATK.Text) + CInt(Txt_StrikerB_ATK.Text) + CInt(Txt_StrikerC_ATK.Text) + CInt(Txt_StrikerD_ATK.Text) + CInt(Txt_StrikerE_ATK.Text))).ToString("#,0")

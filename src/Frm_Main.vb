@@ -175,25 +175,29 @@ Partial Public Class Frm_Main
         End If
 
 
-        ' Average supporter ATK, rounded down. Each text must parse as an Integer, or CInt throws;
-        ' an empty box also throws. The five values are summed as Integer before dividing, so a
-        ' total above Integer.MaxValue overflows. "/" yields a Double, which Math.Floor truncates.
-        ' Example with the defaults: 417107 + 422803 + 434959 + 433985 + 390805 = 2099659, and
-        ' 2099659 / 5 = 419931.8, shown as "419,931".
-        Lbl_AssistATK_Average.Text = Math.Floor((CInt(Txt_AssistA_ATK.Text) + CInt(Txt_AssistB_ATK.Text) + CInt(Txt_AssistC_ATK.Text) + CInt(Txt_AssistD_ATK.Text) + CInt(Txt_AssistE_ATK.Text)) / 5).ToString("#,0")
+        ' A box that setting.ini left empty or non-numeric would make the conversions below throw,
+        ' so the input check names it instead and these labels keep their text.
+        If Function_ChkValue() = 0 Then
+            ' Average supporter ATK, rounded down. Each text must parse as an Integer, which the
+            ' check above makes sure of. The five values are summed as Integer before dividing, so
+            ' a total above Integer.MaxValue overflows. "/" yields a Double, which Math.Floor
+            ' truncates. Example with the defaults: 417107 + 422803 + 434959 + 433985 + 390805 =
+            ' 2099659, and 2099659 / 5 = 419931.8, shown as "419,931".
+            Lbl_AssistATK_Average.Text = Math.Floor((CInt(Txt_AssistA_ATK.Text) + CInt(Txt_AssistB_ATK.Text) + CInt(Txt_AssistC_ATK.Text) + CInt(Txt_AssistD_ATK.Text) + CInt(Txt_AssistE_ATK.Text)) / 5).ToString("#,0")
 
-        ' Each striker gets a quarter of what the partner does not take, so partner plus four
-        ' strikers always sum to 100. Example: partner 20 gives (100 - 20) / 4 = 20.0. A partner
-        ' rate above 100 gives negative rates, and non-numeric text makes CDec throw. The same
-        ' expression is repeated on the next three lines and must stay identical.
-        Lbl_StrikerRate0.Text = ((100 - CDec(Txt_PartnerRate.Text)) / 4).ToString("F1")
-        Lbl_StrikerRate1.Text = ((100 - CDec(Txt_PartnerRate.Text)) / 4).ToString("F1")
-        Lbl_StrikerRate2.Text = ((100 - CDec(Txt_PartnerRate.Text)) / 4).ToString("F1")
-        Lbl_StrikerRate3.Text = ((100 - CDec(Txt_PartnerRate.Text)) / 4).ToString("F1")
+            ' Each striker gets a quarter of what the partner does not take, so partner plus four
+            ' strikers always sum to 100. Example: partner 20 gives (100 - 20) / 4 = 20.0. A
+            ' partner rate above 100 gives negative rates. The same expression is repeated on the
+            ' next three lines and must stay identical.
+            Lbl_StrikerRate0.Text = ((100 - CDec(Txt_PartnerRate.Text)) / 4).ToString("F1")
+            Lbl_StrikerRate1.Text = ((100 - CDec(Txt_PartnerRate.Text)) / 4).ToString("F1")
+            Lbl_StrikerRate2.Text = ((100 - CDec(Txt_PartnerRate.Text)) / 4).ToString("F1")
+            Lbl_StrikerRate3.Text = ((100 - CDec(Txt_PartnerRate.Text)) / 4).ToString("F1")
 
-        ' The three-times rate is whatever the once and twice rates leave of 100. It goes negative
-        ' if those two exceed 100, and no check stops that.
-        Lbl_Skill_3times_Rate.Text = (100 - CDec(Txt_Skill_once_Rate.Text) - CDec(Txt_Skill_2times_Rate.Text)).ToString("F1")
+            ' The three-times rate is whatever the once and twice rates leave of 100. It goes
+            ' negative if those two exceed 100, and no check stops that.
+            Lbl_Skill_3times_Rate.Text = (100 - CDec(Txt_Skill_once_Rate.Text) - CDec(Txt_Skill_2times_Rate.Text)).ToString("F1")
+        End If
 
         ' Results show placeholders until a calculation runs, so nothing stale from a previous
         ' session is displayed.

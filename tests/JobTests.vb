@@ -134,6 +134,12 @@ Public Class JobTests
                        Assert.Equal("47.5", .Lbl_Skill_3times_Rate.Text)
                    End With
                End Sub)
+        ' An attack box that holds no number is named, where its conversion used to crash.
+        Dim seen = Ui.Run(Sub()
+                              Ui.Main.Txt_StrikerA_ATK.Text = "abc"
+                              Ui.Main.Btn_DefaultLoad.PerformClick()
+                          End Sub)
+        Assert.Equal({"入力エラー:Striker_A ATKを確認してください"}, seen)
     End Sub
 
     <Fact>
@@ -182,6 +188,13 @@ Public Class JobTests
         Dim seen = Ui.Restart()
         Assert.DoesNotContain(seen, Function(s) s.StartsWith("初期設定ファイル読込エラー"))
         Ui.Run(Sub() Assert.Equal(closed, Ui.Team()))
+        ' Closed while an assist's ATK box was emptied: the next start names it and opens.
+        Ui.Run(Sub()
+                   Ui.Main.Txt_AssistE_ATK.Text = ""
+                   SystemSettingFileSave()
+               End Sub)
+        Assert.Equal("入力エラー:Assist_E ATKを確認してください", Ui.Restart().First())
+        Ui.Run(Sub() Assert.True(Ui.Main.Visible))
     End Sub
 
     <Fact>
