@@ -35,9 +35,9 @@ Partial Public Class Frm_Main
         ' with Rand.Next(1000). Example: 25.0 gives 250, so draws 0–249 add a second assist.
         Dim TrgSkill_2times_Rate As Integer
         Dim TrgAssistList(4) As String
-        Dim StartLoopCount, CriticalCount, ComboCount As Integer
+        Dim EndLoopCount, CriticalCount, ComboCount As Integer
         ' A Long, because 5000 battle totals can exceed the Integer range once added up.
-        Dim HP_AVE As Long
+        Dim HP_SUM As Long
         Dim HP_MAX As Integer = 0
         ' Starts far above any expected total so the first battle's result replaces it.
         Dim HP_MIN As Integer = 999999999
@@ -148,15 +148,15 @@ Partial Public Class Frm_Main
         'ループ開始
         If Chk_OnceATK.Checked = True Then
             ' Single-battle mode runs one battle and writes the detailed log.
-            StartLoopCount = 0
+            EndLoopCount = 0
         Else
             ' Multi-battle mode runs 5000 battles, numbered 0 to 4999.
-            StartLoopCount = 4999
+            EndLoopCount = 4999
         End If
 
         ' All per-battle arrays are declared inside this loop, but are still cleared explicitly
         ' below.
-        For LoopCount As Integer = 0 To StartLoopCount
+        For LoopCount As Integer = 0 To EndLoopCount
 
             '抽選素俵番号
             Dim TrgNumber As Integer
@@ -172,7 +172,7 @@ Partial Public Class Frm_Main
             Dim TrgDoll_Stk(4) As String
 
             '使用済み確認
-            Dim Skill_0_notuse(4), Skill_1_notuse(4) As Boolean
+            Dim Partner_Slot(4), Filled_Slot(4) As Boolean
 
             'アシスト責任者決定
             Dim TrgAssist(1) As String
@@ -185,19 +185,19 @@ Partial Public Class Frm_Main
             Dim ATK_WK(4) As Integer
 
             'クリティカル率用
-            Dim Rate_Assist_Critical_Singlehit(4) As Integer
-            ' For each slot, the Singlehit array holds the critical chance and the Doublehit array
-            ' the combo chance, both in percent against Rand.Next(100).
-            Dim Rate_Assist_Critical_Doublehit(4) As Integer
+            Dim Rate_Critical(4) As Integer
+            ' For each slot, the critical and the combo chance, both in percent against
+            ' Rand.Next(100).
+            Dim Rate_Combo(4) As Integer
 
             'クリティカル倍率アップ
-            Dim Debuff_Number(4) As Integer
+            Dim CriticalUp(4) As Integer
 
             'アシスト攻撃力・クリティカル率
-            Dim Assist_Critir_Singlehit(2) As Integer
-            ' The Singlehit array holds each assist's attack and the Doublehit array holds its
-            ' critical chance in percent; indices 0 and 1 are the two assist seats.
-            Dim Assist_Critir_Doublehit(2) As Integer
+            Dim Assist_ATK(2) As Integer
+            ' Each assist's attack and critical chance in percent; indices 0 and 1 are the two
+            ' assist seats.
+            Dim Assist_Critical(2) As Integer
 
             'アビリティ内容退避
             Dim TgtAbility(4, 4) As String
@@ -206,10 +206,10 @@ Partial Public Class Frm_Main
             Dim AbilityValue(4, 4) As Integer
 
             'HP・ダメージ合計
-            Dim HP_WK, Assist_Combo As Integer
+            Dim HP_WK, Battle_Damage As Integer
             Dim Result_Name As String = ""
-            ' ComboBuff is the length of the current combo chain, from 0 to 4.
-            Dim ComboBuff As Integer
+            ' The length of the current combo chain, from 0 to 4.
+            Dim Combo_Chain As Integer
 
             'スキル対象順
             Dim StrengthOrder(4) As Integer
@@ -229,11 +229,11 @@ Partial Public Class Frm_Main
                 TrgDoll_1(LoopCount2) = 9
                 StatusHP(LoopCount2) = 0
                 ATK_WK(LoopCount2) = 0
-                Rate_Assist_Critical_Singlehit(LoopCount2) = 0
-                Rate_Assist_Critical_Doublehit(LoopCount2) = 0
-                Debuff_Number(LoopCount2) = 0
-                Skill_0_notuse(LoopCount2) = False
-                Skill_1_notuse(LoopCount2) = False
+                Rate_Critical(LoopCount2) = 0
+                Rate_Combo(LoopCount2) = 0
+                CriticalUp(LoopCount2) = 0
+                Partner_Slot(LoopCount2) = False
+                Filled_Slot(LoopCount2) = False
                 ' "#" marks a slot not yet filled; the letter loops below replace all five.
                 TrgDoll_2(LoopCount2) = "#"
             Next
@@ -252,32 +252,32 @@ Partial Public Class Frm_Main
             ' order, so each threshold must be at least the one before it.
             Select Case TrgNumber
                 Case Is < TrgStrikerList(0)
-                    ' Skill_0_notuse marks the partner's slot: only that slot casts the first
-                    ' skill and triggers the assist attacks in battle. Skill_1_notuse marks a slot
+                    ' Partner_Slot marks the partner's slot: only that slot casts the first
+                    ' skill and triggers the assist attacks in battle. Filled_Slot marks a slot
                     ' as filled for the fill loop below.
-                    Skill_0_notuse(0) = True
+                    Partner_Slot(0) = True
                     TrgDoll_2(0) = Cmb_Partner.Text
-                    Skill_1_notuse(0) = True
+                    Filled_Slot(0) = True
 
                 Case Is < TrgStrikerList(1)
-                    Skill_0_notuse(1) = True
+                    Partner_Slot(1) = True
                     TrgDoll_2(1) = Cmb_Partner.Text
-                    Skill_1_notuse(1) = True
+                    Filled_Slot(1) = True
 
                 Case Is < TrgStrikerList(2)
-                    Skill_0_notuse(2) = True
+                    Partner_Slot(2) = True
                     TrgDoll_2(2) = Cmb_Partner.Text
-                    Skill_1_notuse(2) = True
+                    Filled_Slot(2) = True
 
                 Case Is < TrgStrikerList(3)
-                    Skill_0_notuse(3) = True
+                    Partner_Slot(3) = True
                     TrgDoll_2(3) = Cmb_Partner.Text
-                    Skill_1_notuse(3) = True
+                    Filled_Slot(3) = True
 
                 Case Else
-                    Skill_0_notuse(4) = True
+                    Partner_Slot(4) = True
                     TrgDoll_2(4) = Cmb_Partner.Text
-                    Skill_1_notuse(4) = True
+                    Filled_Slot(4) = True
             End Select
 
             'ユーザープレイの場合パーティ構成をちゃんと作る。　###########################################################################
@@ -329,35 +329,35 @@ Partial Public Class Frm_Main
 
                 Select Case TrgNumber
                     Case Is < TrgStrikerList(0)
-                        ' Skill_1_notuse True means the slot is already filled, whether by the
+                        ' Filled_Slot True means the slot is already filled, whether by the
                         ' partner above or by an earlier pass of this loop.
-                        If Skill_1_notuse(0) = False Then
+                        If Filled_Slot(0) = False Then
                             TrgDoll_2(0) = TrgDoll_Stk(SetCount)
-                            Skill_1_notuse(0) = True
+                            Filled_Slot(0) = True
                             SetCount = SetCount + 1
                         End If
                     Case Is < TrgStrikerList(1)
-                        If Skill_1_notuse(1) = False Then
+                        If Filled_Slot(1) = False Then
                             TrgDoll_2(1) = TrgDoll_Stk(SetCount)
-                            Skill_1_notuse(1) = True
+                            Filled_Slot(1) = True
                             SetCount = SetCount + 1
                         End If
                     Case Is < TrgStrikerList(2)
-                        If Skill_1_notuse(2) = False Then
+                        If Filled_Slot(2) = False Then
                             TrgDoll_2(2) = TrgDoll_Stk(SetCount)
-                            Skill_1_notuse(2) = True
+                            Filled_Slot(2) = True
                             SetCount = SetCount + 1
                         End If
                     Case Is < TrgStrikerList(3)
-                        If Skill_1_notuse(3) = False Then
+                        If Filled_Slot(3) = False Then
                             TrgDoll_2(3) = TrgDoll_Stk(SetCount)
-                            Skill_1_notuse(3) = True
+                            Filled_Slot(3) = True
                             SetCount = SetCount + 1
                         End If
                     Case Else
-                        If Skill_1_notuse(4) = False Then
+                        If Filled_Slot(4) = False Then
                             TrgDoll_2(4) = TrgDoll_Stk(SetCount)
-                            Skill_1_notuse(4) = True
+                            Filled_Slot(4) = True
                             SetCount = SetCount + 1
                         End If
                 End Select
@@ -385,38 +385,38 @@ Partial Public Class Frm_Main
                         ATK_WK(LoopCount2) = Txt_StrikerA_ATK.Text
                         ' The critical chance is the sum of the striker's own buff, the initial
                         ' striker value and the all-striker buff.
-                        Rate_Assist_Critical_Singlehit(LoopCount2) = CInt(Txt_StrikerA_CriticalBuff.Text) + CInt(Txt_Initial_Critical_Striker.Text) + CInt(Txt_All_CriticalBuff.Text)
+                        Rate_Critical(LoopCount2) = CInt(Txt_StrikerA_CriticalBuff.Text) + CInt(Txt_Initial_Critical_Striker.Text) + CInt(Txt_All_CriticalBuff.Text)
                         ' The combo chance also adds the rank bonus from Combo, for example 25 at
                         ' rank A.
-                        Rate_Assist_Critical_Doublehit(LoopCount2) = CInt(Txt_StrikerA_ComboBuff.Text) + CInt(Txt_Initial_Combo_Striker.Text) + Combo + CInt(Txt_All_ComboBuff.Text)
+                        Rate_Combo(LoopCount2) = CInt(Txt_StrikerA_ComboBuff.Text) + CInt(Txt_Initial_Combo_Striker.Text) + Combo + CInt(Txt_All_ComboBuff.Text)
                         ATK_Name(LoopCount2) = Cmb_StrikerA_Name.Text
                         ' CriticalUp raises the crit multiplier in battle by this many hundredths
                         ' of ATK.
-                        Debuff_Number(LoopCount2) = Txt_StrikerA_CriticalUp.Text
+                        CriticalUp(LoopCount2) = Txt_StrikerA_CriticalUp.Text
                     Case "B"
                         ATK_WK(LoopCount2) = Txt_StrikerB_ATK.Text
-                        Rate_Assist_Critical_Singlehit(LoopCount2) = CInt(Txt_StrikerB_CriticalBuff.Text) + CInt(Txt_Initial_Critical_Striker.Text) + CInt(Txt_All_CriticalBuff.Text)
-                        Rate_Assist_Critical_Doublehit(LoopCount2) = CInt(Txt_StrikerB_ComboBuff.Text) + CInt(Txt_Initial_Combo_Striker.Text) + Combo + CInt(Txt_All_ComboBuff.Text)
+                        Rate_Critical(LoopCount2) = CInt(Txt_StrikerB_CriticalBuff.Text) + CInt(Txt_Initial_Critical_Striker.Text) + CInt(Txt_All_CriticalBuff.Text)
+                        Rate_Combo(LoopCount2) = CInt(Txt_StrikerB_ComboBuff.Text) + CInt(Txt_Initial_Combo_Striker.Text) + Combo + CInt(Txt_All_ComboBuff.Text)
                         ATK_Name(LoopCount2) = Cmb_StrikerB_Name.Text
-                        Debuff_Number(LoopCount2) = Txt_StrikerB_CriticalUp.Text
+                        CriticalUp(LoopCount2) = Txt_StrikerB_CriticalUp.Text
                     Case "C"
                         ATK_WK(LoopCount2) = Txt_StrikerC_ATK.Text
-                        Rate_Assist_Critical_Singlehit(LoopCount2) = CInt(Txt_StrikerC_CriticalBuff.Text) + CInt(Txt_Initial_Critical_Striker.Text) + CInt(Txt_All_CriticalBuff.Text)
-                        Rate_Assist_Critical_Doublehit(LoopCount2) = CInt(Txt_StrikerC_ComboBuff.Text) + CInt(Txt_Initial_Combo_Striker.Text) + Combo + CInt(Txt_All_ComboBuff.Text)
+                        Rate_Critical(LoopCount2) = CInt(Txt_StrikerC_CriticalBuff.Text) + CInt(Txt_Initial_Critical_Striker.Text) + CInt(Txt_All_CriticalBuff.Text)
+                        Rate_Combo(LoopCount2) = CInt(Txt_StrikerC_ComboBuff.Text) + CInt(Txt_Initial_Combo_Striker.Text) + Combo + CInt(Txt_All_ComboBuff.Text)
                         ATK_Name(LoopCount2) = Cmb_StrikerC_Name.Text
-                        Debuff_Number(LoopCount2) = Txt_StrikerC_CriticalUp.Text
+                        CriticalUp(LoopCount2) = Txt_StrikerC_CriticalUp.Text
                     Case "D"
                         ATK_WK(LoopCount2) = Txt_StrikerD_ATK.Text
-                        Rate_Assist_Critical_Singlehit(LoopCount2) = CInt(Txt_StrikerD_CriticalBuff.Text) + CInt(Txt_Initial_Critical_Striker.Text) + CInt(Txt_All_CriticalBuff.Text)
-                        Rate_Assist_Critical_Doublehit(LoopCount2) = CInt(Txt_StrikerD_ComboBuff.Text) + CInt(Txt_Initial_Combo_Striker.Text) + Combo + CInt(Txt_All_ComboBuff.Text)
+                        Rate_Critical(LoopCount2) = CInt(Txt_StrikerD_CriticalBuff.Text) + CInt(Txt_Initial_Critical_Striker.Text) + CInt(Txt_All_CriticalBuff.Text)
+                        Rate_Combo(LoopCount2) = CInt(Txt_StrikerD_ComboBuff.Text) + CInt(Txt_Initial_Combo_Striker.Text) + Combo + CInt(Txt_All_ComboBuff.Text)
                         ATK_Name(LoopCount2) = Cmb_StrikerD_Name.Text
-                        Debuff_Number(LoopCount2) = Txt_StrikerD_CriticalUp.Text
+                        CriticalUp(LoopCount2) = Txt_StrikerD_CriticalUp.Text
                     Case "E"
                         ATK_WK(LoopCount2) = Txt_StrikerE_ATK.Text
-                        Rate_Assist_Critical_Singlehit(LoopCount2) = CInt(Txt_StrikerE_CriticalBuff.Text) + CInt(Txt_Initial_Critical_Striker.Text) + CInt(Txt_All_CriticalBuff.Text)
-                        Rate_Assist_Critical_Doublehit(LoopCount2) = CInt(Txt_StrikerE_ComboBuff.Text) + CInt(Txt_Initial_Combo_Striker.Text) + Combo + CInt(Txt_All_ComboBuff.Text)
+                        Rate_Critical(LoopCount2) = CInt(Txt_StrikerE_CriticalBuff.Text) + CInt(Txt_Initial_Critical_Striker.Text) + CInt(Txt_All_CriticalBuff.Text)
+                        Rate_Combo(LoopCount2) = CInt(Txt_StrikerE_ComboBuff.Text) + CInt(Txt_Initial_Combo_Striker.Text) + Combo + CInt(Txt_All_ComboBuff.Text)
                         ATK_Name(LoopCount2) = Cmb_StrikerE_Name.Text
-                        Debuff_Number(LoopCount2) = Txt_StrikerE_CriticalUp.Text
+                        CriticalUp(LoopCount2) = Txt_StrikerE_CriticalUp.Text
                 End Select
             Next
 
@@ -511,8 +511,8 @@ Partial Public Class Frm_Main
                 ' These are cleared per battle. TrgDoll_1(0) is then reused to hold the first
                 ' assist's index.
                 TrgDoll_1(LoopCount2) = 9
-                Assist_Critir_Singlehit(LoopCount2) = 0
-                Assist_Critir_Doublehit(LoopCount2) = 0
+                Assist_ATK(LoopCount2) = 0
+                Assist_Critical(LoopCount2) = 0
                 ' "#" marks an empty assist seat.
                 TrgAssist(LoopCount2) = "#"
             Next
@@ -525,23 +525,23 @@ Partial Public Class Frm_Main
             Select Case TrgNumber
                 Case 0
                     TrgAssist(0) = "A"
-                    Assist_Critir_Singlehit(0) = Txt_AssistA_ATK.Text
+                    Assist_ATK(0) = Txt_AssistA_ATK.Text
                     TrgAssistName(0) = Cmb_AssistA_Name.Text
                 Case 1
                     TrgAssist(0) = "B"
-                    Assist_Critir_Singlehit(0) = Txt_AssistB_ATK.Text
+                    Assist_ATK(0) = Txt_AssistB_ATK.Text
                     TrgAssistName(0) = Cmb_AssistB_Name.Text
                 Case 2
                     TrgAssist(0) = "C"
-                    Assist_Critir_Singlehit(0) = Txt_AssistC_ATK.Text
+                    Assist_ATK(0) = Txt_AssistC_ATK.Text
                     TrgAssistName(0) = Cmb_AssistC_Name.Text
                 Case 3
                     TrgAssist(0) = "D"
-                    Assist_Critir_Singlehit(0) = Txt_AssistD_ATK.Text
+                    Assist_ATK(0) = Txt_AssistD_ATK.Text
                     TrgAssistName(0) = Cmb_AssistD_Name.Text
                 Case 4
                     TrgAssist(0) = "E"
-                    Assist_Critir_Singlehit(0) = Txt_AssistE_ATK.Text
+                    Assist_ATK(0) = Txt_AssistE_ATK.Text
                     TrgAssistName(0) = Cmb_AssistE_Name.Text
             End Select
             ' The first assist's index is kept so the second draw below can reject it.
@@ -567,23 +567,23 @@ Partial Public Class Frm_Main
                 Select Case TrgNumber
                     Case 0
                         TrgAssist(1) = "A"
-                        Assist_Critir_Singlehit(1) = Txt_AssistA_ATK.Text
+                        Assist_ATK(1) = Txt_AssistA_ATK.Text
                         TrgAssistName(1) = Cmb_AssistA_Name.Text
                     Case 1
                         TrgAssist(1) = "B"
-                        Assist_Critir_Singlehit(1) = Txt_AssistB_ATK.Text
+                        Assist_ATK(1) = Txt_AssistB_ATK.Text
                         TrgAssistName(1) = Cmb_AssistB_Name.Text
                     Case 2
                         TrgAssist(1) = "C"
-                        Assist_Critir_Singlehit(1) = Txt_AssistC_ATK.Text
+                        Assist_ATK(1) = Txt_AssistC_ATK.Text
                         TrgAssistName(1) = Cmb_AssistC_Name.Text
                     Case 3
                         TrgAssist(1) = "D"
-                        Assist_Critir_Singlehit(1) = Txt_AssistD_ATK.Text
+                        Assist_ATK(1) = Txt_AssistD_ATK.Text
                         TrgAssistName(1) = Cmb_AssistD_Name.Text
                     Case 4
                         TrgAssist(1) = "E"
-                        Assist_Critir_Singlehit(1) = Txt_AssistE_ATK.Text
+                        Assist_ATK(1) = Txt_AssistE_ATK.Text
                         TrgAssistName(1) = Cmb_AssistE_Name.Text
                 End Select
 
@@ -591,8 +591,8 @@ Partial Public Class Frm_Main
 
             ' Both assists get the same initial critical rate, whether or not a second assist was
             ' drawn.
-            Assist_Critir_Doublehit(0) = Assist_Critir_Doublehit(0) + CInt(Txt_Initia_Critical_Assist.Text)
-            Assist_Critir_Doublehit(1) = Assist_Critir_Doublehit(1) + CInt(Txt_Initia_Critical_Assist.Text)
+            Assist_Critical(0) = Assist_Critical(0) + CInt(Txt_Initia_Critical_Assist.Text)
+            Assist_Critical(1) = Assist_Critical(1) + CInt(Txt_Initia_Critical_Assist.Text)
             ' TrgAssistName(1) is Nothing when there is no second assist, and it prints as an
             ' empty line.
             If Chk_OnceATK.Checked Then
@@ -622,20 +622,20 @@ Partial Public Class Frm_Main
                             Case "ATK"
                                 ATK_WK(LoopCount2) = ATK_WK(LoopCount2) + AbilityValue(LoopCount2, 0)
                             Case "Critical"
-                                Rate_Assist_Critical_Singlehit(LoopCount2) = Rate_Assist_Critical_Singlehit(LoopCount2) + AbilityValue(LoopCount2, 0)
+                                Rate_Critical(LoopCount2) = Rate_Critical(LoopCount2) + AbilityValue(LoopCount2, 0)
                             Case "Combo"
-                                Rate_Assist_Critical_Doublehit(LoopCount2) = Rate_Assist_Critical_Doublehit(LoopCount2) + AbilityValue(LoopCount2, 0)
+                                Rate_Combo(LoopCount2) = Rate_Combo(LoopCount2) + AbilityValue(LoopCount2, 0)
                             ' The All_up entries use fixed bonuses and ignore AbilityValue: ☆5
                             ' gives +8750 ATK, +10 crit and +10 combo, and ☆6 gives +15000, +15
                             ' and +15.
                             Case "All_up☆5"
                                 ATK_WK(LoopCount2) = ATK_WK(LoopCount2) + 8750
-                                Rate_Assist_Critical_Singlehit(LoopCount2) = Rate_Assist_Critical_Singlehit(LoopCount2) + 10
-                                Rate_Assist_Critical_Doublehit(LoopCount2) = Rate_Assist_Critical_Doublehit(LoopCount2) + 10
+                                Rate_Critical(LoopCount2) = Rate_Critical(LoopCount2) + 10
+                                Rate_Combo(LoopCount2) = Rate_Combo(LoopCount2) + 10
                             Case "All_up☆6"
                                 ATK_WK(LoopCount2) = ATK_WK(LoopCount2) + 15000
-                                Rate_Assist_Critical_Singlehit(LoopCount2) = Rate_Assist_Critical_Singlehit(LoopCount2) + 15
-                                Rate_Assist_Critical_Doublehit(LoopCount2) = Rate_Assist_Critical_Doublehit(LoopCount2) + 15
+                                Rate_Critical(LoopCount2) = Rate_Critical(LoopCount2) + 15
+                                Rate_Combo(LoopCount2) = Rate_Combo(LoopCount2) + 15
                         End Select
                     Case 1
                         Select Case TgtAbility(LoopCount2, 1)
@@ -646,17 +646,17 @@ Partial Public Class Frm_Main
                             Case "ATK"
                                 ATK_WK(LoopCount2) = ATK_WK(LoopCount2) + AbilityValue(LoopCount2, 1)
                             Case "Critical"
-                                Rate_Assist_Critical_Singlehit(LoopCount2) = Rate_Assist_Critical_Singlehit(LoopCount2) + AbilityValue(LoopCount2, 1)
+                                Rate_Critical(LoopCount2) = Rate_Critical(LoopCount2) + AbilityValue(LoopCount2, 1)
                             Case "Combo"
-                                Rate_Assist_Critical_Doublehit(LoopCount2) = Rate_Assist_Critical_Doublehit(LoopCount2) + AbilityValue(LoopCount2, 1)
+                                Rate_Combo(LoopCount2) = Rate_Combo(LoopCount2) + AbilityValue(LoopCount2, 1)
                             Case "All_up☆5"
                                 ATK_WK(LoopCount2) = ATK_WK(LoopCount2) + 8750
-                                Rate_Assist_Critical_Singlehit(LoopCount2) = Rate_Assist_Critical_Singlehit(LoopCount2) + 10
-                                Rate_Assist_Critical_Doublehit(LoopCount2) = Rate_Assist_Critical_Doublehit(LoopCount2) + 10
+                                Rate_Critical(LoopCount2) = Rate_Critical(LoopCount2) + 10
+                                Rate_Combo(LoopCount2) = Rate_Combo(LoopCount2) + 10
                             Case "All_up☆6"
                                 ATK_WK(LoopCount2) = ATK_WK(LoopCount2) + 15000
-                                Rate_Assist_Critical_Singlehit(LoopCount2) = Rate_Assist_Critical_Singlehit(LoopCount2) + 15
-                                Rate_Assist_Critical_Doublehit(LoopCount2) = Rate_Assist_Critical_Doublehit(LoopCount2) + 15
+                                Rate_Critical(LoopCount2) = Rate_Critical(LoopCount2) + 15
+                                Rate_Combo(LoopCount2) = Rate_Combo(LoopCount2) + 15
                         End Select
                     Case 2
                         Select Case TgtAbility(LoopCount2, 2)
@@ -667,17 +667,17 @@ Partial Public Class Frm_Main
                             Case "ATK"
                                 ATK_WK(LoopCount2) = ATK_WK(LoopCount2) + AbilityValue(LoopCount2, 2)
                             Case "Critical"
-                                Rate_Assist_Critical_Singlehit(LoopCount2) = Rate_Assist_Critical_Singlehit(LoopCount2) + AbilityValue(LoopCount2, 2)
+                                Rate_Critical(LoopCount2) = Rate_Critical(LoopCount2) + AbilityValue(LoopCount2, 2)
                             Case "Combo"
-                                Rate_Assist_Critical_Doublehit(LoopCount2) = Rate_Assist_Critical_Doublehit(LoopCount2) + AbilityValue(LoopCount2, 2)
+                                Rate_Combo(LoopCount2) = Rate_Combo(LoopCount2) + AbilityValue(LoopCount2, 2)
                             Case "All_up☆5"
                                 ATK_WK(LoopCount2) = ATK_WK(LoopCount2) + 8750
-                                Rate_Assist_Critical_Singlehit(LoopCount2) = Rate_Assist_Critical_Singlehit(LoopCount2) + 10
-                                Rate_Assist_Critical_Doublehit(LoopCount2) = Rate_Assist_Critical_Doublehit(LoopCount2) + 10
+                                Rate_Critical(LoopCount2) = Rate_Critical(LoopCount2) + 10
+                                Rate_Combo(LoopCount2) = Rate_Combo(LoopCount2) + 10
                             Case "All_up☆6"
                                 ATK_WK(LoopCount2) = ATK_WK(LoopCount2) + 15000
-                                Rate_Assist_Critical_Singlehit(LoopCount2) = Rate_Assist_Critical_Singlehit(LoopCount2) + 15
-                                Rate_Assist_Critical_Doublehit(LoopCount2) = Rate_Assist_Critical_Doublehit(LoopCount2) + 15
+                                Rate_Critical(LoopCount2) = Rate_Critical(LoopCount2) + 15
+                                Rate_Combo(LoopCount2) = Rate_Combo(LoopCount2) + 15
                         End Select
                     Case 3
                         Select Case TgtAbility(LoopCount2, 3)
@@ -688,17 +688,17 @@ Partial Public Class Frm_Main
                             Case "ATK"
                                 ATK_WK(LoopCount2) = ATK_WK(LoopCount2) + AbilityValue(LoopCount2, 3)
                             Case "Critical"
-                                Rate_Assist_Critical_Singlehit(LoopCount2) = Rate_Assist_Critical_Singlehit(LoopCount2) + AbilityValue(LoopCount2, 3)
+                                Rate_Critical(LoopCount2) = Rate_Critical(LoopCount2) + AbilityValue(LoopCount2, 3)
                             Case "Combo"
-                                Rate_Assist_Critical_Doublehit(LoopCount2) = Rate_Assist_Critical_Doublehit(LoopCount2) + AbilityValue(LoopCount2, 3)
+                                Rate_Combo(LoopCount2) = Rate_Combo(LoopCount2) + AbilityValue(LoopCount2, 3)
                             Case "All_up☆5"
                                 ATK_WK(LoopCount2) = ATK_WK(LoopCount2) + 8750
-                                Rate_Assist_Critical_Singlehit(LoopCount2) = Rate_Assist_Critical_Singlehit(LoopCount2) + 10
-                                Rate_Assist_Critical_Doublehit(LoopCount2) = Rate_Assist_Critical_Doublehit(LoopCount2) + 10
+                                Rate_Critical(LoopCount2) = Rate_Critical(LoopCount2) + 10
+                                Rate_Combo(LoopCount2) = Rate_Combo(LoopCount2) + 10
                             Case "All_up☆6"
                                 ATK_WK(LoopCount2) = ATK_WK(LoopCount2) + 15000
-                                Rate_Assist_Critical_Singlehit(LoopCount2) = Rate_Assist_Critical_Singlehit(LoopCount2) + 15
-                                Rate_Assist_Critical_Doublehit(LoopCount2) = Rate_Assist_Critical_Doublehit(LoopCount2) + 15
+                                Rate_Critical(LoopCount2) = Rate_Critical(LoopCount2) + 15
+                                Rate_Combo(LoopCount2) = Rate_Combo(LoopCount2) + 15
                         End Select
 
                     Case 4
@@ -710,17 +710,17 @@ Partial Public Class Frm_Main
                             Case "ATK"
                                 ATK_WK(LoopCount2) = ATK_WK(LoopCount2) + AbilityValue(LoopCount2, 4)
                             Case "Critical"
-                                Rate_Assist_Critical_Singlehit(LoopCount2) = Rate_Assist_Critical_Singlehit(LoopCount2) + AbilityValue(LoopCount2, 4)
+                                Rate_Critical(LoopCount2) = Rate_Critical(LoopCount2) + AbilityValue(LoopCount2, 4)
                             Case "Combo"
-                                Rate_Assist_Critical_Doublehit(LoopCount2) = Rate_Assist_Critical_Doublehit(LoopCount2) + AbilityValue(LoopCount2, 4)
+                                Rate_Combo(LoopCount2) = Rate_Combo(LoopCount2) + AbilityValue(LoopCount2, 4)
                             Case "All_up☆5"
                                 ATK_WK(LoopCount2) = ATK_WK(LoopCount2) + 8750
-                                Rate_Assist_Critical_Singlehit(LoopCount2) = Rate_Assist_Critical_Singlehit(LoopCount2) + 10
-                                Rate_Assist_Critical_Doublehit(LoopCount2) = Rate_Assist_Critical_Doublehit(LoopCount2) + 10
+                                Rate_Critical(LoopCount2) = Rate_Critical(LoopCount2) + 10
+                                Rate_Combo(LoopCount2) = Rate_Combo(LoopCount2) + 10
                             Case "All_up☆6"
                                 ATK_WK(LoopCount2) = ATK_WK(LoopCount2) + 15000
-                                Rate_Assist_Critical_Singlehit(LoopCount2) = Rate_Assist_Critical_Singlehit(LoopCount2) + 15
-                                Rate_Assist_Critical_Doublehit(LoopCount2) = Rate_Assist_Critical_Doublehit(LoopCount2) + 15
+                                Rate_Critical(LoopCount2) = Rate_Critical(LoopCount2) + 15
+                                Rate_Combo(LoopCount2) = Rate_Combo(LoopCount2) + 15
                         End Select
                 End Select
 
@@ -771,7 +771,7 @@ Partial Public Class Frm_Main
             For LoopCount2 As Integer = 0 To 4
                 ' Only the partner's slot has this flag, so the first skill always comes from the
                 ' partner and fires in every battle.
-                If Skill_0_notuse(LoopCount2) Then
+                If Partner_Slot(LoopCount2) Then
                     If Chk_OnceATK.Checked Then
                         Txt_Result.AppendText("◆Skill_1◆" & vbCrLf)
                         Txt_Result.AppendText(ATK_Name(LoopCount2) & "_Skill発動!" & vbCrLf)
@@ -1740,10 +1740,10 @@ Partial Public Class Frm_Main
             '戦闘開始　##################################################################################################################################
             HP_WK = 10
 
-            ' Assist_Combo collects this battle's total damage from strikers and assists alike; it
+            ' Battle_Damage collects this battle's total damage from strikers and assists alike; it
             ' is the value reported per battle.
-            Assist_Combo = 0
-            ComboBuff = 0
+            Battle_Damage = 0
+            Combo_Chain = 0
 
             If Chk_OnceATK.Checked Then
                 Txt_Result.AppendText("◆戦闘開始◆" & vbCrLf)
@@ -1760,45 +1760,45 @@ Partial Public Class Frm_Main
                 For LoopCount2 As Integer = 0 To 4
                     ' The assists attack once per round, just before the partner's slot attacks,
                     ' and only then.
-                    If Skill_0_notuse(LoopCount2) Then
+                    If Partner_Slot(LoopCount2) Then
                         ' Crit chances are whole percents compared with Rand.Next(100), 0 to 99. A
                         ' chance of 100 or more always crits, and 0 or less never does. Assist
                         ' crits count toward CriticalCount as well.
-                        If Rand.Next(100) < Assist_Critir_Doublehit(0) Then
-                            ' Assist_Combo is an Integer, so each Double sum is converted back on
+                        If Rand.Next(100) < Assist_Critical(0) Then
+                            ' Battle_Damage is an Integer, so each Double sum is converted back on
                             ' assignment, and VB rounds a half to the even neighbour. Example:
                             ' with 12345 ATK the crit is 18517.5. From a total of 0 this gives
                             ' 18518, but from a total of 1 it gives 18518 again, so only 18517 is
                             ' added. The log line always shows CInt(18517.5) = 18518, so the
                             ' logged hits can differ from the total by one.
-                            Assist_Combo = Assist_Combo + (Assist_Critir_Singlehit(0) * 1.5)
+                            Battle_Damage = Battle_Damage + (Assist_ATK(0) * 1.5)
                             CriticalCount = CriticalCount + 1
                             If Chk_OnceATK.Checked Then
                                 Txt_Result.AppendText(TrgAssistName(0) + "：Crt_Ast" & vbCrLf)
-                                Txt_Result.AppendText(CInt(Assist_Critir_Singlehit(0) * 1.5) & vbCrLf)
+                                Txt_Result.AppendText(CInt(Assist_ATK(0) * 1.5) & vbCrLf)
                             End If
                         Else
-                            Assist_Combo = Assist_Combo + Assist_Critir_Singlehit(0)
+                            Battle_Damage = Battle_Damage + Assist_ATK(0)
                             If Chk_OnceATK.Checked Then
                                 Txt_Result.AppendText(TrgAssistName(0) + "：Ast" & vbCrLf)
-                                Txt_Result.AppendText(Assist_Critir_Singlehit(0) & vbCrLf)
+                                Txt_Result.AppendText(Assist_ATK(0) & vbCrLf)
                             End If
                         End If
 
                         ' "#" in TrgAssist(1) means no second assist was drawn for this battle.
                         If Not TrgAssist(1) = "#" Then
-                            If Rand.Next(100) < Assist_Critir_Doublehit(1) Then
-                                Assist_Combo = Assist_Combo + (Assist_Critir_Singlehit(1) * 1.5)
+                            If Rand.Next(100) < Assist_Critical(1) Then
+                                Battle_Damage = Battle_Damage + (Assist_ATK(1) * 1.5)
                                 CriticalCount = CriticalCount + 1
                                 If Chk_OnceATK.Checked Then
                                     Txt_Result.AppendText(TrgAssistName(1) + "：Crt_Ast" & vbCrLf)
-                                    Txt_Result.AppendText(CInt(Assist_Critir_Singlehit(1) * 1.5) & vbCrLf)
+                                    Txt_Result.AppendText(CInt(Assist_ATK(1) * 1.5) & vbCrLf)
                                 End If
                             Else
-                                Assist_Combo = Assist_Combo + Assist_Critir_Singlehit(1)
+                                Battle_Damage = Battle_Damage + Assist_ATK(1)
                                 If Chk_OnceATK.Checked Then
                                     Txt_Result.AppendText(TrgAssistName(1) + "：Ast" & vbCrLf)
-                                    Txt_Result.AppendText(Assist_Critir_Singlehit(1) & vbCrLf)
+                                    Txt_Result.AppendText(Assist_ATK(1) & vbCrLf)
                                 End If
                             End If
                         End If
@@ -1806,35 +1806,35 @@ Partial Public Class Frm_Main
 
                     ' Striker crits use the slot's final critical rate, which includes its base,
                     ' the global buffs and the rolled ability.
-                    If Rand.Next(100) < Rate_Assist_Critical_Singlehit(LoopCount2) Then
+                    If Rand.Next(100) < Rate_Critical(LoopCount2) Then
                         ' A striker crit multiplies by 1.5 plus CriticalUp as a percent; "/" is
                         ' floating division, so small values still count. Example: ATK 20000 with
-                        ' Debuff_Number 20 gives 20000 × 1.7 = 34000. The same rounding as the
+                        ' CriticalUp 20 gives 20000 × 1.7 = 34000. The same rounding as the
                         ' assist hits applies when this is added to the Integer total.
-                        Assist_Combo = Assist_Combo + (ATK_WK(LoopCount2) * (1.5 + (Debuff_Number(LoopCount2) / 100)))
+                        Battle_Damage = Battle_Damage + (ATK_WK(LoopCount2) * (1.5 + (CriticalUp(LoopCount2) / 100)))
                         CriticalCount = CriticalCount + 1
                         If Chk_OnceATK.Checked Then
                             Txt_Result.AppendText(ATK_Name(LoopCount2) + "：Crt_ATK" & vbCrLf)
-                            Txt_Result.AppendText(CInt(ATK_WK(LoopCount2) * (1.5 + (Debuff_Number(LoopCount2) / 100))) & vbCrLf)
+                            Txt_Result.AppendText(CInt(ATK_WK(LoopCount2) * (1.5 + (CriticalUp(LoopCount2) / 100))) & vbCrLf)
                         End If
                     Else
-                        Assist_Combo = Assist_Combo + ATK_WK(LoopCount2)
+                        Battle_Damage = Battle_Damage + ATK_WK(LoopCount2)
                         If Chk_OnceATK.Checked Then
                             Txt_Result.AppendText(ATK_Name(LoopCount2) + "：ATK" & vbCrLf)
                             Txt_Result.AppendText(ATK_WK(LoopCount2) & vbCrLf)
                         End If
                     End If
 
-                    ' The combo chain is capped at four. Once ComboBuff reaches 4, the next
+                    ' The combo chain is capped at four. Once Combo_Chain reaches 4, the next
                     ' attacker still deals damage but rolls no combo: the chain is banked and a
-                    ' counterattack is taken at once. Example: combos on slots 0–3 give ComboBuff
+                    ' counterattack is taken at once. Example: combos on slots 0–3 give Combo_Chain
                     ' 4, so slot 4 attacks, then 4 is added to ComboCount and HP_WK drops by one.
-                    If ComboBuff < 4 Then
-                        ' A successful combo roll takes no counterattack. ComboBuff is never reset
+                    If Combo_Chain < 4 Then
+                        ' A successful combo roll takes no counterattack. Combo_Chain is never reset
                         ' at the start of a round, so a chain carries from slot 4 into slot 0 of
                         ' the next round.
-                        If Rand.Next(100) < Rate_Assist_Critical_Doublehit(LoopCount2) Then
-                            ComboBuff = ComboBuff + 1
+                        If Rand.Next(100) < Rate_Combo(LoopCount2) Then
+                            Combo_Chain = Combo_Chain + 1
                             If Chk_OnceATK.Checked Then
                                 Txt_Result.AppendText("Combo!" & vbCrLf)
                             End If
@@ -1842,11 +1842,11 @@ Partial Public Class Frm_Main
                             ' A failed roll banks the chain into ComboCount, clears it and costs
                             ' one counterattack. Adding zero when no chain was running would not
                             ' change ComboCount either.
-                            If ComboBuff > 0 Then
-                                ComboCount = ComboCount + ComboBuff
+                            If Combo_Chain > 0 Then
+                                ComboCount = ComboCount + Combo_Chain
                             End If
 
-                            ComboBuff = 0
+                            Combo_Chain = 0
                             ' Every counterattack costs one of the 10 HP set above.
                             HP_WK = HP_WK - 1
                             If Chk_OnceATK.Checked Then
@@ -1856,8 +1856,8 @@ Partial Public Class Frm_Main
                     Else
                         ' This is reached only when the chain has hit its cap of 4, so exactly 4
                         ' is banked.
-                        ComboCount = ComboCount + ComboBuff
-                        ComboBuff = 0
+                        ComboCount = ComboCount + Combo_Chain
+                        Combo_Chain = 0
                         HP_WK = HP_WK - 1
                         If Chk_OnceATK.Checked Then
                             Txt_Result.AppendText("▽反撃▽" & vbCrLf)
@@ -1885,7 +1885,7 @@ Partial Public Class Frm_Main
             If Chk_OnceATK.Checked = False Then
                 ' "00000000,0" pads to at least nine digits with group separators from the current
                 ' culture. Example: 1234567 becomes "001,234,567".
-                SB.Append(Assist_Combo.ToString("00000000,0"))
+                SB.Append(Battle_Damage.ToString("00000000,0"))
                 SB.Append(vbTab)
                 ' "00" pads to two digits, so 3 becomes "03", while 123 stays at three digits.
                 SB.Append(ComboCount.ToString("00"))
@@ -1896,22 +1896,22 @@ Partial Public Class Frm_Main
 
 
             ' In single-battle mode this single total is also the average shown.
-            HP_AVE = HP_AVE + Assist_Combo
+            HP_SUM = HP_SUM + Battle_Damage
 
-            If HP_MAX < Assist_Combo Then
-                HP_MAX = Assist_Combo
+            If HP_MAX < Battle_Damage Then
+                HP_MAX = Battle_Damage
             End If
 
             ' A total at or above 999,999,999 would never replace the starting minimum.
-            If HP_MIN > Assist_Combo Then
-                HP_MIN = Assist_Combo
+            If HP_MIN > Battle_Damage Then
+                HP_MIN = Battle_Damage
             End If
 
         Next
 
         ' The division is by the battle count, 1 or 5000, and VB "/" gives a Double. Example: a
         ' sum of 1,250,000,000 over 5000 battles shows "250,000".
-        Lbl_Result_Ave.Text = (HP_AVE / (StartLoopCount + 1)).ToString("#,0")
+        Lbl_Result_Ave.Text = (HP_SUM / (EndLoopCount + 1)).ToString("#,0")
 
         ' Single-battle mode keeps the appended log and leaves the maximum and minimum at "---".
         If Chk_OnceATK.Checked = False Then
