@@ -32,16 +32,16 @@ Partial Public Class Frm_Main
         ' "#,0" groups thousands, e.g. 12345 shows as "12,345".
         Lbl_StrikerATK_Sum.Text = Math.Floor(CDec(CInt(Txt_StrikerA_ATK.Text) + CInt(Txt_StrikerB_ATK.Text) + CInt(Txt_StrikerC_ATK.Text) + CInt(Txt_StrikerD_ATK.Text) + CInt(Txt_StrikerE_ATK.Text))).ToString("#,0")
         ' VB "/" yields a Double, so Floor drops the fraction: a total of 12 shows as 2, not 2.4.
-        Lbl_AssistATK_Average.Text = Math.Floor((CInt(Txt_AssistA_ATK.Text) + CInt(Txt_AssistB_ATK.Text) + CInt(Txt_AssistC_ATK.Text) + CInt(Txt_AssistD_ATK.Text) + CInt(Txt_AssistE_ATK.Text)) / CInt(5)).ToString("#,0")
+        Lbl_AssistATK_Average.Text = Math.Floor((CInt(Txt_AssistA_ATK.Text) + CInt(Txt_AssistB_ATK.Text) + CInt(Txt_AssistC_ATK.Text) + CInt(Txt_AssistD_ATK.Text) + CInt(Txt_AssistE_ATK.Text)) / 5).ToString("#,0")
         ' All four striker rates share the rest equally: a partner rate of 20 gives (100 - 20) / 4
         ' = 20.0 each.
-        Lbl_StrikerRate0.Text = CDec((CDec(100) - CDec(Txt_PartnerRate.Text)) / CDec(4)).ToString("F1")
-        Lbl_StrikerRate1.Text = CDec((CDec(100) - CDec(Txt_PartnerRate.Text)) / CDec(4)).ToString("F1")
-        Lbl_StrikerRate2.Text = CDec((CDec(100) - CDec(Txt_PartnerRate.Text)) / CDec(4)).ToString("F1")
-        Lbl_StrikerRate3.Text = CDec((CDec(100) - CDec(Txt_PartnerRate.Text)) / CDec(4)).ToString("F1")
+        Lbl_StrikerRate0.Text = ((100 - CDec(Txt_PartnerRate.Text)) / 4).ToString("F1")
+        Lbl_StrikerRate1.Text = ((100 - CDec(Txt_PartnerRate.Text)) / 4).ToString("F1")
+        Lbl_StrikerRate2.Text = ((100 - CDec(Txt_PartnerRate.Text)) / 4).ToString("F1")
+        Lbl_StrikerRate3.Text = ((100 - CDec(Txt_PartnerRate.Text)) / 4).ToString("F1")
         ' With the defaults 5.0 and 47.5 this gives 47.5. It goes negative if the two rates exceed
         ' 100.
-        Lbl_Skill_3times_Rate.Text = (CDec(100) - CDec(Txt_Skill_once_Rate.Text) - CDec(Txt_Skill_2times_Rate.Text)).ToString("F1")
+        Lbl_Skill_3times_Rate.Text = (100 - CDec(Txt_Skill_once_Rate.Text) - CDec(Txt_Skill_2times_Rate.Text)).ToString("F1")
 
 
     End Sub
