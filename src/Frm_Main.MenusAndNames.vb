@@ -83,14 +83,8 @@ Partial Public Class Frm_Main
             ' Cleared each time so the dialog does not offer the previously chosen file name.
             .FileName = ""
 
-            Dim iFileName As String
-
             If .ShowDialog() = Windows.Forms.DialogResult.OK Then
-                iFileName = .FileName
-
-                Dim ReturnValue As Integer
-
-                ReturnValue = SettingFileRead(iFileName)
+                SettingFileRead(.FileName)
                 ReCalc()
             End If
 
@@ -105,14 +99,9 @@ Partial Public Class Frm_Main
         With Me.SaveFileDialog
             .Filter = "設定ファイル(*.sgs)|*.sgs"
             .FileName = ""
-            Dim iFileName As String
 
             If .ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-                iFileName = .FileName
-
-                Dim ReturnValue As Integer
-
-                ReturnValue = SettingFileSave(iFileName)
+                SettingFileSave(.FileName)
             End If
 
         End With

@@ -91,7 +91,6 @@ Public Class Frm_MemberInfo
     '---------------------------------------------------------------------------------------
     '---------------------------------------------------------------------------------------
     Private Sub Btn_OverWrite_Click(sender As Object, e As EventArgs) Handles Btn_OverWrite.Click
-        Dim iReturnCode As Integer
         ' This uses the live selection rather than iSelectMember_Old. The two are equal once a
         ' switch has finished. Members edited earlier already hold their changes in the array from
         ' the switch handler, so saving writes every visited member, not just the one shown. This
@@ -114,16 +113,15 @@ Public Class Frm_MemberInfo
             .CriUp = Txt_Member_CriticalUp.Text                                                                                     '2013/11/13
         End With
         ' The return code is not checked, and the form closes whether or not the save succeeded.
-        iReturnCode = MemberInfoFileSave()
+        MemberInfoFileSave()
         Me.Close()
     End Sub
     '---------------------------------------------------------------------------------------
     '---------------------------------------------------------------------------------------
     Private Sub Btn_Cancel_Click(sender As Object, e As EventArgs) Handles Btn_Cancel.Click
-        Dim iReturnCode As Integer
         ' Re-reading the file throws away edits that the switch handler kept in memory for other
         ' members, so Cancel discards all of them, not only the visible fields.
-        iReturnCode = MemberInfoFileRead()
+        MemberInfoFileRead()
         Me.Close()
     End Sub
     '---------------------------------------------------------------------------------------

@@ -398,12 +398,9 @@ Module Module_FileIO
         ' Writes the 101 label,value rows that SystemSettingFileRead expects, in the same order.
         ' The label text is for a person opening the file, since the reader matches on position
         ' only. Values are written as they stand, with no quoting.
-        Dim iFileName As String
-        iFileName = "setting.ini"
-
         ' False overwrites an existing setting.ini. There is no Try here, so an open or write
         ' failure propagates to the caller instead of showing a message box and a code.
-        Dim fs As New StreamWriter(iFileName, False, Encoding.GetEncoding("Shift_JIS"))
+        Dim fs As New StreamWriter("setting.ini", False, Encoding.GetEncoding("Shift_JIS"))
         ' The first four rows, partner, rank and the two team-wide buffs, are read back at fields
         ' 1, 3, 5 and 7.
         fs.Write("パートナー選択")
@@ -1984,13 +1981,10 @@ Module Module_FileIO
     ''' commas.
     ''' </summary>
     Public Function MemberInfoFileSave() As Integer
-        Dim iFileName As String
-        iFileName = "member_info.list"
-
         ' False overwrites an existing member_info.list. There is no Try here, so an open or write
         ' failure reaches the caller as an exception rather than as a nonzero code. When the
         ' method returns, it returns 0.
-        Dim fs As New StreamWriter(iFileName, False, Encoding.GetEncoding("Shift_JIS"))
+        Dim fs As New StreamWriter("member_info.list", False, Encoding.GetEncoding("Shift_JIS"))
         For i As Integer = 0 To 37
             '------------------------------------------------------------
             With iMemberInfoArray(i)
