@@ -85,56 +85,54 @@ Partial Public Class Frm_Main
 
     ''' <summary>
     ''' The five ability boxes per striker, AbiValue0 to AbiValue4, share one rule set: digits only,
-    ''' blank becomes "0", no recompute. The handler names say Abi0 to Abi4 while the controls are
-    ''' AbiValue0 to AbiValue4. The Handles clause is what binds each handler to its box, not the
-    ''' name.
+    ''' blank becomes "0", no recompute.
     ''' </summary>
-    Private Sub Txt_StrikerA_Abi0_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerA_AbiValue0.KeyPress
+    Private Sub Txt_StrikerA_AbiValue0_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerA_AbiValue0.KeyPress
         If (e.KeyChar < CChar("0") OrElse e.KeyChar > CChar("9")) AndAlso e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
-    Private Sub Txt_StrikerA_Abi0_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerA_AbiValue0.LostFocus
+    Private Sub Txt_StrikerA_AbiValue0_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerA_AbiValue0.LostFocus
         If Txt_StrikerA_AbiValue0.Text = "" Then
             Txt_StrikerA_AbiValue0.Text = "0"
         End If
     End Sub
-    Private Sub Txt_StrikerA_Abi1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerA_AbiValue1.KeyPress
+    Private Sub Txt_StrikerA_AbiValue1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerA_AbiValue1.KeyPress
         If (e.KeyChar < CChar("0") OrElse e.KeyChar > CChar("9")) AndAlso e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
-    Private Sub Txt_StrikerA_Abi1_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerA_AbiValue1.LostFocus
+    Private Sub Txt_StrikerA_AbiValue1_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerA_AbiValue1.LostFocus
         If Txt_StrikerA_AbiValue1.Text = "" Then
             Txt_StrikerA_AbiValue1.Text = "0"
         End If
     End Sub
-    Private Sub Txt_StrikerA_Abi2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerA_AbiValue2.KeyPress
+    Private Sub Txt_StrikerA_AbiValue2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerA_AbiValue2.KeyPress
         If (e.KeyChar < CChar("0") OrElse e.KeyChar > CChar("9")) AndAlso e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
-    Private Sub Txt_StrikerA_Abi2_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerA_AbiValue2.LostFocus
+    Private Sub Txt_StrikerA_AbiValue2_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerA_AbiValue2.LostFocus
         If Txt_StrikerA_AbiValue2.Text = "" Then
             Txt_StrikerA_AbiValue2.Text = "0"
         End If
     End Sub
-    Private Sub Txt_StrikerA_Abi3_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerA_AbiValue3.KeyPress
+    Private Sub Txt_StrikerA_AbiValue3_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerA_AbiValue3.KeyPress
         If (e.KeyChar < CChar("0") OrElse e.KeyChar > CChar("9")) AndAlso e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
-    Private Sub Txt_StrikerA_Abi3_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerA_AbiValue3.LostFocus
+    Private Sub Txt_StrikerA_AbiValue3_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerA_AbiValue3.LostFocus
         If Txt_StrikerA_AbiValue3.Text = "" Then
             Txt_StrikerA_AbiValue3.Text = "0"
         End If
     End Sub
-    Private Sub Txt_StrikerA_Abi4_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerA_AbiValue4.KeyPress
+    Private Sub Txt_StrikerA_AbiValue4_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerA_AbiValue4.KeyPress
         If (e.KeyChar < CChar("0") OrElse e.KeyChar > CChar("9")) AndAlso e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
-    Private Sub Txt_StrikerA_Abi4_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerA_AbiValue4.LostFocus
+    Private Sub Txt_StrikerA_AbiValue4_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerA_AbiValue4.LostFocus
         If Txt_StrikerA_AbiValue4.Text = "" Then
             Txt_StrikerA_AbiValue4.Text = "0"
         End If
@@ -195,52 +193,52 @@ Partial Public Class Frm_Main
         End If
     End Sub
 
-    Private Sub Txt_StrikerB_Abi0_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerB_AbiValue0.KeyPress
+    Private Sub Txt_StrikerB_AbiValue0_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerB_AbiValue0.KeyPress
         If (e.KeyChar < CChar("0") OrElse e.KeyChar > CChar("9")) AndAlso e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
-    Private Sub Txt_StrikerB_Abi0_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerB_AbiValue0.LostFocus
+    Private Sub Txt_StrikerB_AbiValue0_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerB_AbiValue0.LostFocus
         If Txt_StrikerB_AbiValue0.Text = "" Then
             Txt_StrikerB_AbiValue0.Text = "0"
         End If
     End Sub
-    Private Sub Txt_StrikerB_Abi1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerB_AbiValue1.KeyPress
+    Private Sub Txt_StrikerB_AbiValue1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerB_AbiValue1.KeyPress
         If (e.KeyChar < CChar("0") OrElse e.KeyChar > CChar("9")) AndAlso e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
-    Private Sub Txt_StrikerB_Abi1_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerB_AbiValue1.LostFocus
+    Private Sub Txt_StrikerB_AbiValue1_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerB_AbiValue1.LostFocus
         If Txt_StrikerB_AbiValue1.Text = "" Then
             Txt_StrikerB_AbiValue1.Text = "0"
         End If
     End Sub
-    Private Sub Txt_StrikerB_Abi2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerB_AbiValue2.KeyPress
+    Private Sub Txt_StrikerB_AbiValue2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerB_AbiValue2.KeyPress
         If (e.KeyChar < CChar("0") OrElse e.KeyChar > CChar("9")) AndAlso e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
-    Private Sub Txt_StrikerB_Abi2_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerB_AbiValue2.LostFocus
+    Private Sub Txt_StrikerB_AbiValue2_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerB_AbiValue2.LostFocus
         If Txt_StrikerB_AbiValue2.Text = "" Then
             Txt_StrikerB_AbiValue2.Text = "0"
         End If
     End Sub
-    Private Sub Txt_StrikerB_Abi3_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerB_AbiValue3.KeyPress
+    Private Sub Txt_StrikerB_AbiValue3_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerB_AbiValue3.KeyPress
         If (e.KeyChar < CChar("0") OrElse e.KeyChar > CChar("9")) AndAlso e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
-    Private Sub Txt_StrikerB_Abi3_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerB_AbiValue3.LostFocus
+    Private Sub Txt_StrikerB_AbiValue3_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerB_AbiValue3.LostFocus
         If Txt_StrikerB_AbiValue3.Text = "" Then
             Txt_StrikerB_AbiValue3.Text = "0"
         End If
     End Sub
-    Private Sub Txt_StrikerB_Abi4_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerB_AbiValue4.KeyPress
+    Private Sub Txt_StrikerB_AbiValue4_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerB_AbiValue4.KeyPress
         If (e.KeyChar < CChar("0") OrElse e.KeyChar > CChar("9")) AndAlso e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
-    Private Sub Txt_StrikerB_Abi4_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerB_AbiValue4.LostFocus
+    Private Sub Txt_StrikerB_AbiValue4_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerB_AbiValue4.LostFocus
         If Txt_StrikerB_AbiValue4.Text = "" Then
             Txt_StrikerB_AbiValue4.Text = "0"
         End If
@@ -292,52 +290,52 @@ Partial Public Class Frm_Main
         End If
     End Sub
 
-    Private Sub Txt_StrikerC_Abi0_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerC_AbiValue0.KeyPress
+    Private Sub Txt_StrikerC_AbiValue0_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerC_AbiValue0.KeyPress
         If (e.KeyChar < CChar("0") OrElse e.KeyChar > CChar("9")) AndAlso e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
-    Private Sub Txt_StrikerC_Abi0_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerC_AbiValue0.LostFocus
+    Private Sub Txt_StrikerC_AbiValue0_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerC_AbiValue0.LostFocus
         If Txt_StrikerC_AbiValue0.Text = "" Then
             Txt_StrikerC_AbiValue0.Text = "0"
         End If
     End Sub
-    Private Sub Txt_StrikerC_Abi1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerC_AbiValue1.KeyPress
+    Private Sub Txt_StrikerC_AbiValue1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerC_AbiValue1.KeyPress
         If (e.KeyChar < CChar("0") OrElse e.KeyChar > CChar("9")) AndAlso e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
-    Private Sub Txt_StrikerC_Abi1_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerC_AbiValue1.LostFocus
+    Private Sub Txt_StrikerC_AbiValue1_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerC_AbiValue1.LostFocus
         If Txt_StrikerC_AbiValue1.Text = "" Then
             Txt_StrikerC_AbiValue1.Text = "0"
         End If
     End Sub
-    Private Sub Txt_StrikerC_Abi2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerC_AbiValue2.KeyPress
+    Private Sub Txt_StrikerC_AbiValue2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerC_AbiValue2.KeyPress
         If (e.KeyChar < CChar("0") OrElse e.KeyChar > CChar("9")) AndAlso e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
-    Private Sub Txt_StrikerC_Abi2_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerC_AbiValue2.LostFocus
+    Private Sub Txt_StrikerC_AbiValue2_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerC_AbiValue2.LostFocus
         If Txt_StrikerC_AbiValue2.Text = "" Then
             Txt_StrikerC_AbiValue2.Text = "0"
         End If
     End Sub
-    Private Sub Txt_StrikerC_Abi3_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerC_AbiValue3.KeyPress
+    Private Sub Txt_StrikerC_AbiValue3_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerC_AbiValue3.KeyPress
         If (e.KeyChar < CChar("0") OrElse e.KeyChar > CChar("9")) AndAlso e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
-    Private Sub Txt_StrikerC_Abi3_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerC_AbiValue3.LostFocus
+    Private Sub Txt_StrikerC_AbiValue3_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerC_AbiValue3.LostFocus
         If Txt_StrikerC_AbiValue3.Text = "" Then
             Txt_StrikerC_AbiValue3.Text = "0"
         End If
     End Sub
-    Private Sub Txt_StrikerC_Abi4_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerC_AbiValue4.KeyPress
+    Private Sub Txt_StrikerC_AbiValue4_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerC_AbiValue4.KeyPress
         If (e.KeyChar < CChar("0") OrElse e.KeyChar > CChar("9")) AndAlso e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
-    Private Sub Txt_StrikerC_Abi4_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerC_AbiValue4.LostFocus
+    Private Sub Txt_StrikerC_AbiValue4_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerC_AbiValue4.LostFocus
         If Txt_StrikerC_AbiValue4.Text = "" Then
             Txt_StrikerC_AbiValue4.Text = "0"
         End If
@@ -389,52 +387,52 @@ Partial Public Class Frm_Main
         End If
     End Sub
 
-    Private Sub Txt_StrikerD_Abi0_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerD_AbiValue0.KeyPress
+    Private Sub Txt_StrikerD_AbiValue0_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerD_AbiValue0.KeyPress
         If (e.KeyChar < CChar("0") OrElse e.KeyChar > CChar("9")) AndAlso e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
-    Private Sub Txt_StrikerD_Abi0_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerD_AbiValue0.LostFocus
+    Private Sub Txt_StrikerD_AbiValue0_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerD_AbiValue0.LostFocus
         If Txt_StrikerD_AbiValue0.Text = "" Then
             Txt_StrikerD_AbiValue0.Text = "0"
         End If
     End Sub
-    Private Sub Txt_StrikerD_Abi1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerD_AbiValue1.KeyPress
+    Private Sub Txt_StrikerD_AbiValue1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerD_AbiValue1.KeyPress
         If (e.KeyChar < CChar("0") OrElse e.KeyChar > CChar("9")) AndAlso e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
-    Private Sub Txt_StrikerD_Abi1_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerD_AbiValue1.LostFocus
+    Private Sub Txt_StrikerD_AbiValue1_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerD_AbiValue1.LostFocus
         If Txt_StrikerD_AbiValue1.Text = "" Then
             Txt_StrikerD_AbiValue1.Text = "0"
         End If
     End Sub
-    Private Sub Txt_StrikerD_Abi2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerD_AbiValue2.KeyPress
+    Private Sub Txt_StrikerD_AbiValue2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerD_AbiValue2.KeyPress
         If (e.KeyChar < CChar("0") OrElse e.KeyChar > CChar("9")) AndAlso e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
-    Private Sub Txt_StrikerD_Abi2_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerD_AbiValue2.LostFocus
+    Private Sub Txt_StrikerD_AbiValue2_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerD_AbiValue2.LostFocus
         If Txt_StrikerD_AbiValue2.Text = "" Then
             Txt_StrikerD_AbiValue2.Text = "0"
         End If
     End Sub
-    Private Sub Txt_StrikerD_Abi3_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerD_AbiValue3.KeyPress
+    Private Sub Txt_StrikerD_AbiValue3_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerD_AbiValue3.KeyPress
         If (e.KeyChar < CChar("0") OrElse e.KeyChar > CChar("9")) AndAlso e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
-    Private Sub Txt_StrikerD_Abi3_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerD_AbiValue3.LostFocus
+    Private Sub Txt_StrikerD_AbiValue3_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerD_AbiValue3.LostFocus
         If Txt_StrikerD_AbiValue3.Text = "" Then
             Txt_StrikerD_AbiValue3.Text = "0"
         End If
     End Sub
-    Private Sub Txt_StrikerD_Abi4_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerD_AbiValue4.KeyPress
+    Private Sub Txt_StrikerD_AbiValue4_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerD_AbiValue4.KeyPress
         If (e.KeyChar < CChar("0") OrElse e.KeyChar > CChar("9")) AndAlso e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
-    Private Sub Txt_StrikerD_Abi4_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerD_AbiValue4.LostFocus
+    Private Sub Txt_StrikerD_AbiValue4_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerD_AbiValue4.LostFocus
         If Txt_StrikerD_AbiValue4.Text = "" Then
             Txt_StrikerD_AbiValue4.Text = "0"
         End If
@@ -486,52 +484,52 @@ Partial Public Class Frm_Main
         End If
     End Sub
 
-    Private Sub Txt_StrikerE_Abi0_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerE_AbiValue0.KeyPress
+    Private Sub Txt_StrikerE_AbiValue0_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerE_AbiValue0.KeyPress
         If (e.KeyChar < CChar("0") OrElse e.KeyChar > CChar("9")) AndAlso e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
-    Private Sub Txt_StrikerE_Abi0_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerE_AbiValue0.LostFocus
+    Private Sub Txt_StrikerE_AbiValue0_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerE_AbiValue0.LostFocus
         If Txt_StrikerE_AbiValue0.Text = "" Then
             Txt_StrikerE_AbiValue0.Text = "0"
         End If
     End Sub
-    Private Sub Txt_StrikerE_Abi1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerE_AbiValue1.KeyPress
+    Private Sub Txt_StrikerE_AbiValue1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerE_AbiValue1.KeyPress
         If (e.KeyChar < CChar("0") OrElse e.KeyChar > CChar("9")) AndAlso e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
-    Private Sub Txt_StrikerE_Abi1_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerE_AbiValue1.LostFocus
+    Private Sub Txt_StrikerE_AbiValue1_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerE_AbiValue1.LostFocus
         If Txt_StrikerE_AbiValue1.Text = "" Then
             Txt_StrikerE_AbiValue1.Text = "0"
         End If
     End Sub
-    Private Sub Txt_StrikerE_Abi2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerE_AbiValue2.KeyPress
+    Private Sub Txt_StrikerE_AbiValue2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerE_AbiValue2.KeyPress
         If (e.KeyChar < CChar("0") OrElse e.KeyChar > CChar("9")) AndAlso e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
-    Private Sub Txt_StrikerE_Abi2_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerE_AbiValue2.LostFocus
+    Private Sub Txt_StrikerE_AbiValue2_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerE_AbiValue2.LostFocus
         If Txt_StrikerE_AbiValue2.Text = "" Then
             Txt_StrikerE_AbiValue2.Text = "0"
         End If
     End Sub
-    Private Sub Txt_StrikerE_Abi3_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerE_AbiValue3.KeyPress
+    Private Sub Txt_StrikerE_AbiValue3_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerE_AbiValue3.KeyPress
         If (e.KeyChar < CChar("0") OrElse e.KeyChar > CChar("9")) AndAlso e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
-    Private Sub Txt_StrikerE_Abi3_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerE_AbiValue3.LostFocus
+    Private Sub Txt_StrikerE_AbiValue3_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerE_AbiValue3.LostFocus
         If Txt_StrikerE_AbiValue3.Text = "" Then
             Txt_StrikerE_AbiValue3.Text = "0"
         End If
     End Sub
-    Private Sub Txt_StrikerE_Abi4_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerE_AbiValue4.KeyPress
+    Private Sub Txt_StrikerE_AbiValue4_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_StrikerE_AbiValue4.KeyPress
         If (e.KeyChar < CChar("0") OrElse e.KeyChar > CChar("9")) AndAlso e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
-    Private Sub Txt_StrikerE_Abi4_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerE_AbiValue4.LostFocus
+    Private Sub Txt_StrikerE_AbiValue4_LostFocus(sender As Object, e As EventArgs) Handles Txt_StrikerE_AbiValue4.LostFocus
         If Txt_StrikerE_AbiValue4.Text = "" Then
             Txt_StrikerE_AbiValue4.Text = "0"
         End If
