@@ -207,7 +207,6 @@ Partial Public Class Frm_Main
 
             'HP・ダメージ合計
             Dim HP_WK, Battle_Damage As Integer
-            Dim Result_Name As String = ""
             ' The length of the current combo chain, from 0 to 4.
             Dim Combo_Chain As Integer
 
