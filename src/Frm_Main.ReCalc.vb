@@ -23,9 +23,11 @@ Partial Public Class Frm_Main
     'FUNCTIONS
     '============================================================================================
     Private Sub ReCalc()
-        ' An empty or non-numeric box would make the conversions below throw, so the input check
-        ' names it instead and nothing is recomputed.
-        If (Function_ChkValue()) Then
+        ' An empty or non-numeric box among those converted below would make them throw, so the
+        ' input check names it instead and nothing is recomputed. A typo in any other box is left
+        ' to Start's input check.
+        If Not (IsNumeric(Txt_StrikerA_ATK.Text) And IsNumeric(Txt_StrikerB_ATK.Text) And IsNumeric(Txt_StrikerC_ATK.Text) And IsNumeric(Txt_StrikerD_ATK.Text) And IsNumeric(Txt_StrikerE_ATK.Text) And IsNumeric(Txt_AssistA_ATK.Text) And IsNumeric(Txt_AssistB_ATK.Text) And IsNumeric(Txt_AssistC_ATK.Text) And IsNumeric(Txt_AssistD_ATK.Text) And IsNumeric(Txt_AssistE_ATK.Text) And IsNumeric(Txt_PartnerRate.Text) And IsNumeric(Txt_Skill_once_Rate.Text) And IsNumeric(Txt_Skill_2times_Rate.Text)) Then
+            Call Function_ChkValue()
             Exit Sub
         End If
         ' CInt rounds each value to a whole number, and a total above Integer.MaxValue overflows.

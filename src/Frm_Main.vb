@@ -175,9 +175,12 @@ Partial Public Class Frm_Main
         End If
 
 
-        ' A box that setting.ini left empty or non-numeric would make the conversions below throw,
-        ' so the input check names it instead and these labels keep their text.
-        If Function_ChkValue() = 0 Then
+        ' A box converted below that setting.ini left empty or non-numeric would make it throw, so
+        ' the input check names it instead and these labels keep their text. A typo in any other
+        ' box is left to Start's input check.
+        If Not (IsNumeric(Txt_AssistA_ATK.Text) And IsNumeric(Txt_AssistB_ATK.Text) And IsNumeric(Txt_AssistC_ATK.Text) And IsNumeric(Txt_AssistD_ATK.Text) And IsNumeric(Txt_AssistE_ATK.Text) And IsNumeric(Txt_PartnerRate.Text) And IsNumeric(Txt_Skill_once_Rate.Text) And IsNumeric(Txt_Skill_2times_Rate.Text)) Then
+            Call Function_ChkValue()
+        Else
             ' Average supporter ATK, rounded down. Each text must parse as an Integer, which the
             ' check above makes sure of. The five values are summed as Integer before dividing, so
             ' a total above Integer.MaxValue overflows. "/" yields a Double, which Math.Floor

@@ -158,6 +158,19 @@ Public Class JobTests
                        Assert.Equal({"15.0", "15.0", "15.0", "15.0"}, {.Lbl_StrikerRate0.Text, .Lbl_StrikerRate1.Text, .Lbl_StrikerRate2.Text, .Lbl_StrikerRate3.Text})
                    End With
                End Sub)
+        ' A typo in a buff box is left to Start: the file opens with no message and its sums show.
+        Dim typo = Path.GetFullPath("typo.sgs")
+        Ui.Run(Sub()
+                   With Ui.Main
+                       .Txt_StrikerB_CriticalBuff.Text = "1O"
+                       .Txt_StrikerA_ATK.Text = "0"
+                       .Txt_AssistA_ATK.Text = "0"
+                       SettingFileSave(typo)
+                   End With
+               End Sub)
+        Dim seen = Ui.Run(Sub() Ui.Main.Menu_FileOpen.PerformClick(), Ui.Choose(typo))
+        Assert.DoesNotContain(seen, Function(s) s.StartsWith("入力エラー"))
+        Ui.Run(Sub() Assert.Equal({"1,841,249", "336,510"}, {Ui.Main.Lbl_StrikerATK_Sum.Text, Ui.Main.Lbl_AssistATK_Average.Text}))
     End Sub
 
     <Fact>

@@ -105,11 +105,12 @@ Friend Module Ui
     End Function
 
     ''' <summary>Answers the main window's file dialog as a user does in Mono's: types the path and
-    ''' presses Open/Save.</summary>
+    ''' presses Open/Save. Any other window, such as a message box, is closed.</summary>
     Public Function Choose(file As String) As Action(Of Form)
         Return Sub(f)
                    Dim field = Function(d As FileDialog, name As String) GetType(FileDialog).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(d)
-                   Dim dialog = {Main.OpenFileDialog, CType(Main.SaveFileDialog, FileDialog)}.First(Function(d) field(d, "form") Is f)
+                   Dim dialog = {Main.OpenFileDialog, CType(Main.SaveFileDialog, FileDialog)}.FirstOrDefault(Function(d) field(d, "form") Is f)
+                   If dialog Is Nothing Then f.Close() : Return
                    CType(field(dialog, "fileNameComboBox"), ComboBox).Text = file
                    CType(field(dialog, "openSaveButton"), Button).PerformClick()
                End Sub
